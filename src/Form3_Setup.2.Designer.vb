@@ -1,0 +1,4 @@
+Partial Class Form3_Setup
+    Inherits System.Windows.Forms.Form
+
+End Class
