@@ -43,9 +43,9 @@ Partial Public Class Form1
     Friend WithEvents DataColumn3 As System.Data.DataColumn
     Friend WithEvents DataColumn4 As System.Data.DataColumn
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Private WithEvents PanelDemo As System.Windows.Forms.Panel
+    Friend WithEvents PanelDemo As System.Windows.Forms.Panel
     Private WithEvents Label1 As System.Windows.Forms.Label
-    Private WithEvents PanelRequest As System.Windows.Forms.Panel
+    Friend WithEvents PanelRequest As System.Windows.Forms.Panel
     Private WithEvents Panel1 As System.Windows.Forms.Panel
     Private WithEvents LabelRead As System.Windows.Forms.Label
     Friend WithEvents ComboItem1 As DevComponents.Editors.ComboItem

@@ -389,4 +389,57 @@ Partial Public Class Form3_Setup
 
     End Sub
 
+    ''' <summary>
+    ''' Writes every value that Form1.Konfiguration_Laden reads back, as "Key:Value" lines, into
+    ''' Form1.gb_FileConfigName. An existing file is overwritten only after the user agrees.
+    ''' </summary>
+    Private Sub SaveINIValues()
+        If IO.File.Exists(Form1.gb_FileConfigName) Then
+            If MessageBox.Show(Class1.t_KONFIG_EXISTS_UEBERSCHREIBEN, Class1.t_KONFIGURATION_SPEICHERN_HD, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
+        End If
+        Try
+            Using w As New IO.StreamWriter(Form1.gb_FileConfigName, False)
+                For Each Column As DataGridViewColumn In Form1.DataGridViewX1.Columns
+                    w.WriteLine("Table_ColField:" & Column.Name & " = " & Column.Visible.ToString)
+                    w.WriteLine("Table_ColName:" & Column.Name & " = " & Column.HeaderText)
+                Next
+                w.WriteLine("DeviceConnection_RS232:" & Form1._DeviceConnectionCOM)
+                w.WriteLine("DeviceConnection_TCP:" & Form1._DeviceConnectionTCP)
+                w.WriteLine("SQLTable:" & Form1.SQLTable)
+                w.WriteLine("SQLFieldName_Date:" & Form1.SQLFieldName_Date)
+                w.WriteLine("SQLFieldName_Typ:" & Form1.SQLFieldName_Typ)
+                w.WriteLine("SQLFieldName_User:" & Form1.SQLFieldname_User)
+                w.WriteLine("SQLFieldName_F1:" & Form1.SQLFieldname_F1)
+                w.WriteLine("SQLFieldName_F2:" & Form1.SQLFieldname_F2)
+                w.WriteLine("SQLFieldName_F3:" & Form1.SQLFieldname_F3)
+                w.WriteLine("SQLFieldName_F4:" & Form1.SQLFieldname_F4)
+                w.WriteLine("SQLFieldName_F5:" & Form1.SQLFieldname_F5)
+                w.WriteLine("SQLFieldName_Rx1:" & Form1.SQLFieldname_Rx1)
+                w.WriteLine("SQLFieldName_Rx2:" & Form1.SQLFieldname_Rx2)
+                w.WriteLine("SQLFieldName_Rx3:" & Form1.SQLFieldname_Rx3)
+                w.WriteLine("SQLWeightListTable:" & Form1.TB_SQLWiegelisteTableName.Text)
+                w.WriteLine("SQLWeightListF1:" & Form1.SQLWiegelisteF1)
+                w.WriteLine("SQLWeightListF2:" & Form1.SQLWiegelisteF2)
+                w.WriteLine("SQLWeightListF3:" & Form1.SQLWiegelisteF3)
+                w.WriteLine("SQLSKUMode:" & Form1.ZenrizoSKUMode.ToString)
+                w.WriteLine("SQLSKUTable:" & Form1.SKUTable)
+                w.WriteLine("SQLSKUField1:" & Form1.SKUField1)
+                w.WriteLine("SQLSKUField2:" & Form1.SKUField2)
+                w.WriteLine("Zenrizo14To13MaskMode:" & Form1.ModeZenrizo14To13Mask.ToString)
+                w.WriteLine("Data_RemoveNullByte:" & Form1._RemoveNullByte.ToString)
+                w.WriteLine("Data_ASCIIFilter:" & Form1._FilterAscii.ToString)
+                w.WriteLine("Data_NUMFilter:" & Form1._FilterNum.ToString)
+                w.WriteLine("StartEndFilter:" & Form1._StartEndFilter.ToString)
+                w.WriteLine("StartEndCharStart:" & Form1._StartChar.ToString("X2"))
+                w.WriteLine("StartEndCharEnd:" & Form1._EndChar.ToString("X2"))
+                w.WriteLine("LANTimer:" & Form1._LanTimer.ToString)
+                w.WriteLine("TCPTimer:" & Form1._TcpTimer.ToString)
+                w.WriteLine("TCPThreadSleepTime:" & Form1._TcpThreadSleep.ToString)
+                w.WriteLine("TypID:" & Form1._Typ)
+            End Using
+        Catch ex As Exception
+            MessageBox.Show(Class1.t_KONFIG_SCHREIBFEHLER & vbCrLf & ex.Message, Class1.t_KONFIGURATION_SPEICHERN_HD, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
 End Class
