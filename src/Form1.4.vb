@@ -108,10 +108,6 @@ Partial Public Class Form1
         CheckBoxItem_SQLWiegelisteAktiv.Text = "SQL Weight List"
         Label3_ArtTextHilfe.Text = "Please use item"
 
-        ' Mono binds BindingSource1 before DataSet1 holds Table1 (designer order) and leaves it on a
-        ' read-only list; naming the member again binds it to Table1.
-        BindingSource1.DataMember = "Table1"
-
         ' File.Exists returns False for a Nothing or empty path, so in that case the table stays
         ' empty.
         If IO.File.Exists(gbFileName) Then

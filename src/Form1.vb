@@ -262,6 +262,9 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' Mono binds BindingSource1 before DataSet1 holds Table1 (designer order) and leaves it on a
+        ' read-only list; naming the member again, before the grids bind, binds it to Table1.
+        BindingSource1.DataMember = "Table1"
     End Sub
 
 End Class
