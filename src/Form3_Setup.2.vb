@@ -390,6 +390,72 @@ Partial Public Class Form3_Setup
     End Sub
 
     ''' <summary>
+    ''' Writes the connection in the form Do_StartConnection splits at its colons:
+    ''' RS232:port:speed:data bits:stop bits:parity.
+    ''' </summary>
+    Private Sub BT_OkCom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_OkCom.Click
+        If ListBox1.SelectedItem Is Nothing Then
+            MessageBox.Show(Class1.t_Selectcomport, TabItem1.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+        TB_Com.Text = "RS232:" & ListBox1.SelectedItem.ToString & ":" & ComboBoxSpeed.Text & ":" & ComboBoxData.Text & ":" & ComboBoxStop.Text & ":" & ComboBoxParity.Text.ToLower
+    End Sub
+
+    Private Sub BT_OkTcp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_OkTcp.Click
+        TB_TCP.Text = "TCP:" & ComboBox1.Text & ":" & TBPort1.Text
+    End Sub
+
+    ''' <summary>
+    ''' The defaults are those Form1 declares (_LanTimer, _TcpTimer, _TcpThreadSleep: 1000 ms) and
+    ''' the default of the RTS_DTR_Control setting.
+    ''' </summary>
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+        CheckBoxRtsDtrControl.Checked = CBool(My.Settings.Properties("RTS_DTR_Control").DefaultValue)
+        NumericUpDown_LanTimer.Value = 1000
+    End Sub
+
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+        NumericUpDown_TcpTimerValue.Value = 1000
+        NumericUpDown_TcpThreadSleep.Value = 1000
+    End Sub
+
+    Private Sub ButtonX3_Default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3_Default.Click
+        TB_SQLWiegelistTabelle.Text = Class1.t_SQLWiegelisteTabelleStandard
+        TextBox_SQLWiegelisteF1.Text = Class1.t_SQLWiegelisteF1
+        TextBox_SQLWiegelisteF2.Text = Class1.t_SQLWiegelisteF2
+        TextBox_SQLWiegelisteF3.Text = Class1.t_SQLWiegelisteF3
+    End Sub
+
+    Private Sub CheckBoxRequestStringOn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxRequestStringOn.CheckedChanged
+        GroupBoxRequest.Enabled = CheckBoxRequestStringOn.Checked
+    End Sub
+
+    Private Sub CheckBox_Split_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Split.CheckedChanged
+        TextBox_Split.Enabled = CheckBox_Split.Checked
+    End Sub
+
+    Private Sub CheckBoxX_ArvatorSKUMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxX_ArvatorSKUMode.CheckedChanged
+        GroupPanel_Zenrizo.Visible = CheckBoxX_ArvatorSKUMode.Checked
+    End Sub
+
+    ''' <summary>
+    ''' The split positions are labelled by the Rx column headers as the Layout grid holds them now.
+    ''' </summary>
+    Private Sub TabItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabItem3.Click
+        For Each row As System.Windows.Forms.DataGridViewRow In dgvKonfig.Rows
+            Dim myLabel As Control = GroupBox10.Controls("Label_" & row.Cells("col_FieldName").Value.ToString)
+            If myLabel IsNot Nothing Then myLabel.Text = "[" & row.Cells("col_FieldName").Value.ToString & "]: " & row.Cells("col_FieldText").Value
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows the SQL test panel; Load has already enabled its button or its hint by Form1's mode.
+    ''' </summary>
+    Private Sub TabItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabItem5.Click
+        Panel1.Visible = True
+    End Sub
+
+    ''' <summary>
     ''' Writes every value that Form1.Konfiguration_Laden reads back, as "Key:Value" lines, into
     ''' Form1.gb_FileConfigName. An existing file is overwritten only after the user agrees.
     ''' </summary>
