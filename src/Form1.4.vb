@@ -109,8 +109,11 @@ Partial Public Class Form1
         Label3_ArtTextHilfe.Text = "Please use item"
 
         ' Mono binds BindingSource1 before DataSet1 holds Table1 (designer order) and leaves it on a
-        ' read-only list; naming the member again binds it to Table1.
+        ' read-only list; naming the member again binds it to Table1. The grid matched its columns
+        ' to that list, so it is bound again to show Table1's values.
         BindingSource1.DataMember = "Table1"
+        DataGridViewX1.DataSource = Nothing
+        DataGridViewX1.DataSource = BindingSource1
 
         ' File.Exists returns False for a Nothing or empty path, so in that case the table stays
         ' empty.

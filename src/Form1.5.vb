@@ -519,6 +519,10 @@ Partial Public Class Form1
         SaveValuesIfColExist("Rx2", mySpeicherZeile, "Rx2", i_RX2)
         SaveValuesIfColExist("Rx3", mySpeicherZeile, "Rx3", i_RX3)
         mySpeicherZeile.EndEdit()
+        ' Mono's grid adds a row for both ItemAdded events of AddNew and EndEdit; a reset rebuilds its
+        ' rows from the table, and MoveLast goes to the newest row as the start does.
+        BindingSource1.ResetBindings(False)
+        BindingSource1.MoveLast()
 
         BlockCtr += 1
 

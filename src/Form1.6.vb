@@ -79,6 +79,9 @@ Partial Public Class Form1
         ' This must run before DruckQuelleDGV is set and printing starts, because it removes
         ' columns from dgv1. BeginPrint then sums the widths of the remaining columns.
         PreparePrintArtikel()
+        ' Mono's preview keeps a status-dialog controller it finds on the document (and leaves its
+        ' own there), so the preview starts from a plain controller.
+        PrintDocument1.PrintController = New StandardPrintController
         DruckQuelleDGV = dgv1
         DruckHeader = "PC_Waage_Win"
         DruckUserName = UserName
@@ -100,6 +103,8 @@ Partial Public Class Form1
 
     Private Sub BT_TablePrint_Click(sender As Object, e As EventArgs) Handles BT_TablePrint.Click
         PreparePrintArtikel()
+        ' A preview may have left its controller on the document; printing goes to the printer again.
+        PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController)
         DruckQuelleDGV = dgv1
         DruckHeader = "PC_Waage_Win"
         DruckUserName = UserName
@@ -243,8 +248,9 @@ Partial Public Class Form1
                 ColWidth = CShort(Math.Floor(colRatio * (CDbl(e.MarginBounds.Width) / CDbl(nTotalWidth))))
 
                 ' Each column overwrites RowHeight, so every row uses the height of the last
-                ' column's header text plus 11.
-                RowHeight = CShort(e.Graphics.MeasureString(dgvColObj.HeaderText, dgvColObj.InheritedStyle.Font, ColWidth).Height + 11)
+                ' column's header text plus 11. The columns have no style of their own, so font and
+                ' colour are the grid's DefaultCellStyle (a column's InheritedStyle has none in Mono).
+                RowHeight = CShort(e.Graphics.MeasureString(dgvColObj.HeaderText, DruckQuelleDGV.DefaultCellStyle.Font, ColWidth).Height + 11)
                 xColStartPos.Add(xPos)
                 xColWidth.Add(ColWidth)
                 xColType.Add(dgvColObj.GetType)
@@ -277,7 +283,7 @@ Partial Public Class Form1
                         Dim DataGridColumn As DataGridViewColumn = DruckQuelleDGV.Columns(xColIndex)
                         e.Graphics.FillRectangle(New SolidBrush(Drawing.Color.LightGray), New Rectangle(CInt(xColStartPos(xColIndex)), yPos, CInt(xColWidth(xColIndex)), RowHeight))
                         e.Graphics.DrawRectangle(Pens.Black, New Rectangle(CInt(xColStartPos(xColIndex)), yPos, CInt(xColWidth(xColIndex)), RowHeight))
-                        e.Graphics.DrawString(DataGridColumn.HeaderText, DataGridColumn.InheritedStyle.Font, New SolidBrush(DataGridColumn.InheritedStyle.ForeColor), New RectangleF(CSng(xColStartPos(xColIndex)), CSng(yPos), CSng(xColWidth(xColIndex)), CSng(RowHeight)), oStringFormat)
+                        e.Graphics.DrawString(DataGridColumn.HeaderText, DruckQuelleDGV.DefaultCellStyle.Font, New SolidBrush(DruckQuelleDGV.DefaultCellStyle.ForeColor), New RectangleF(CSng(xColStartPos(xColIndex)), CSng(yPos), CSng(xColWidth(xColIndex)), CSng(RowHeight)), oStringFormat)
                     Next 'For each DGV Column
                     NewPage = False
                 End If 'NewPage
