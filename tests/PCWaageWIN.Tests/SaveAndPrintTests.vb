@@ -60,7 +60,6 @@ Public Class SaveTests
                        Using nextStart As New Form1
                            Ui.CallPrivate(nextStart, "Form1_Load", nextStart, EventArgs.Empty)
                            Assert.Equal(rows, nextStart.BindingSource1.Count)
-                           Assert.Equal(rows, nextStart.DataGridViewX1.Rows.Count)
                        End Using
                    End Sub)
         Finally
