@@ -156,9 +156,10 @@ Partial Public Class Form1
                     Dim Coms As String() = IO.Ports.SerialPort.GetPortNames
                     If Coms.Length = 0 Then
                         MessageBox.Show("No Serial Ports Available!", para1, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        ' Close only requests closing. The remaining lines of this method still
-                        ' run.
+                        ' Close only requests closing, so the method is left here: the switch
+                        ' below would show a further message that keeps the program open.
                         Close()
+                        Exit Sub
                     End If
                     SwitchButton1.Value = True
                 Case "START_TCP"

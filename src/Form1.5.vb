@@ -519,6 +519,9 @@ Partial Public Class Form1
         SaveValuesIfColExist("Rx2", mySpeicherZeile, "Rx2", i_RX2)
         SaveValuesIfColExist("Rx3", mySpeicherZeile, "Rx3", i_RX3)
         mySpeicherZeile.EndEdit()
+        ' Mono's DataView reports the new row as added twice (AddNew and EndEdit) and its grid adds
+        ' a row each time; rebinding shows each row once.
+        BindingSource1.ResetBindings(False)
 
         BlockCtr += 1
 
