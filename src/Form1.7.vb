@@ -151,6 +151,9 @@ Partial Public Class Form1
                 ' The message shows the table and filter used, so a miss can be checked against
                 ' the database.
                 If BindingSource_SQLWiegelist.Count <= 0 Then
+                    ' Mono raises no CurrentItemChanged when DS1.Clear empties the list; this raises
+                    ' it, so the fields are cleared and the list is marked inactive.
+                    BindingSource_SQLWiegelist.ResetCurrentItem()
                     MessageBox.Show("Record not found in SQL Weight List" & vbCrLf & TB_SQLWiegelisteTableName.Text & _
                                     vbCrLf & SQL_Filter, sender.text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If

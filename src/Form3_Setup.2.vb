@@ -442,4 +442,14 @@ Partial Public Class Form3_Setup
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Checks the saved SQL settings by writing one test row through InsertSQLValue, which shows
+    ''' SQL's own message when it fails.
+    ''' </summary>
+    Private Sub ButtonSqlTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSqlTest.Click
+        If InsertSQLValue(Form1.UserName, "Test", "Test", "Test", "0") Then
+            MessageBox.Show("Test row written to " & Form1.SQLTable, ButtonSqlTest.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
 End Class

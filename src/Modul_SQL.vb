@@ -121,8 +121,8 @@ Module Modul_SQL
                 Dim sqlcmd As New SqlCommand(strSQL, conn)
 
                 ' All eleven parameters are always added, even for columns that were left out. A
-                ' Nothing value counts as not supplied, so a configured column whose variable was
-                ' never set makes the insert fail.
+                ' Nothing value counts as not supplied, so any variable never set makes the insert
+                ' fail, even one whose column was left out.
                 sqlcmd.Parameters.AddWithValue("@xDate", myDate)
                 sqlcmd.Parameters.AddWithValue("@xTyp", SQL_TypID)
                 sqlcmd.Parameters.AddWithValue("@xUser", SQL_User)
