@@ -2,15 +2,12 @@ Imports System.IO
 Imports System.Linq
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Reflection
 
 ''' <summary>
 ''' The main window's jobs: readings from a scale over TCP, saving them as rows, the clear buttons
 ''' of F1 to F5, the table's navigator and Software > Exit.
 ''' </summary>
 Public Class MainWindowTests
-    Private Shared ReadOnly BlockCtr As FieldInfo = GetType(Form1).GetField("BlockCtr", BindingFlags.NonPublic Or BindingFlags.Instance)
-    Private Shared ReadOnly ReadCtr As FieldInfo = GetType(Form1).GetField("ReadCtr", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     ''' <summary>Waits up to ten seconds for the UI thread to see the condition.</summary>
     Private Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
@@ -46,7 +43,7 @@ Public Class MainWindowTests
     Public Sub ScaleReadingsOverTcpShowCountLogAndSaveInAutomaticMode()
         Dim f As Form1 = TheProgram.Main()
         Dim connection As String = Form1._DeviceConnectionTCP, timer As Integer = Form1._TcpTimer, sleep As Integer = Form1._TcpThreadSleep
-        Dim saves As Object = BlockCtr.GetValue(f), reads As Object = ReadCtr.GetValue(f)
+        Dim saves As Object = Ui.Field(f, "BlockCtr"), reads As Object = Ui.Field(f, "ReadCtr")
         Dim weightGroup As Boolean = Ui.Run(Function() f.GroupPanel2.Enabled)
         Dim listener As New TcpListener(IPAddress.Loopback, 21000)
         listener.Start()
@@ -54,7 +51,7 @@ Public Class MainWindowTests
             Form1._DeviceConnectionTCP = "TCP:127.0.0.1:21000"
             Form1._TcpTimer = 100
             Form1._TcpThreadSleep = 100
-            BlockCtr.SetValue(f, 0)
+            Ui.SetField(f, "BlockCtr", 0)
             File.Delete(Class1.LogFile)
             Dim rows As Integer = Ui.Run(Function() f.BindingSource1.Count)
             Dim counter As Label = CType(Ui.Run(Function() f.Controls.Find("LabelRead", True)(0)), Label)
@@ -92,8 +89,8 @@ Public Class MainWindowTests
             Form1._DeviceConnectionTCP = connection
             Form1._TcpTimer = timer
             Form1._TcpThreadSleep = sleep
-            BlockCtr.SetValue(f, saves)
-            ReadCtr.SetValue(f, reads)
+            Ui.SetField(f, "BlockCtr", saves)
+            Ui.SetField(f, "ReadCtr", reads)
         End Try
     End Sub
 
@@ -116,7 +113,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ReadingFiltersCutTrimAndKeepOnlyWhatTheyAllow()
         Dim f As Form1 = TheProgram.Main()
-        Dim reads As Object = ReadCtr.GetValue(f)
+        Dim reads As Object = Ui.Field(f, "ReadCtr")
         Dim shown = Function(data As String, startEnd As Boolean, nul As Boolean, ascii As Boolean, num As Boolean) As String
                         Form1._StartEndFilter = startEnd
                         Form1._RemoveNullByte = nul
@@ -133,21 +130,21 @@ Public Class MainWindowTests
             Assert.Equal("12,5", shown(ChrW(0) & "+ 12,5 kg" & ChrW(0), False, True, False, True))
             Assert.Equal("before", shown("0012.34 kg" & ChrW(3), True, False, False, False))
             Assert.Equal("before", shown(New String(ChrW(0), 8), False, True, False, False))
-            Assert.Equal(CInt(reads) + 2, ReadCtr.GetValue(f))
+            Assert.Equal(CInt(reads) + 2, Ui.Field(f, "ReadCtr"))
         Finally
             Form1._StartEndFilter = False
             Form1._RemoveNullByte = False
             Form1._FilterAscii = False
             Form1._FilterNum = False
-            ReadCtr.SetValue(f, reads)
+            Ui.SetField(f, "ReadCtr", reads)
         End Try
     End Sub
 
     <Fact>
     Public Sub SaveAddsARowOfTheVisibleColumnsAndClearsTheFieldsNotHeld()
         Dim f As Form1 = TheProgram.Main()
-        Dim saves As Object = BlockCtr.GetValue(f), user As String = Form1.UserName
-        BlockCtr.SetValue(f, 0)
+        Dim saves As Object = Ui.Field(f, "BlockCtr"), user As String = Form1.UserName
+        Ui.SetField(f, "BlockCtr", 0)
         Form1.UserName = "Anna"
         PC_Waage_WIN.My.Settings.HoldValuesF1 = False
         Ui.Run(Sub()
@@ -169,15 +166,15 @@ Public Class MainWindowTests
             PC_Waage_WIN.My.Settings.HoldValuesF1 = True
             Ui.Run(Sub() f.DataGridViewX1.Columns("Rx3").Visible = True)
             Form1.UserName = user
-            BlockCtr.SetValue(f, saves)
+            Ui.SetField(f, "BlockCtr", saves)
         End Try
     End Sub
 
     <Fact>
     Public Sub SplitTakesRxFromTheConfiguredPartsAndTheAddonDisplayMirrorsTheChosenOne()
         Dim f As Form1 = TheProgram.Main()
-        Dim saves As Object = BlockCtr.GetValue(f)
-        BlockCtr.SetValue(f, 0)
+        Dim saves As Object = Ui.Field(f, "BlockCtr")
+        Ui.SetField(f, "BlockCtr", 0)
         With PC_Waage_WIN.My.Settings
             .SplitActive = True : .SplitChar = ";" : .SplitRx1Pos = 2 : .SplitRx2Pos = 0 : .SplitRx3Pos = 1 : .AddonDisplayView = 2
         End With
@@ -191,15 +188,15 @@ Public Class MainWindowTests
             With PC_Waage_WIN.My.Settings
                 .SplitActive = False : .SplitChar = "" : .SplitRx1Pos = 0 : .SplitRx2Pos = 0 : .SplitRx3Pos = 0 : .AddonDisplayView = 1
             End With
-            BlockCtr.SetValue(f, saves)
+            Ui.SetField(f, "BlockCtr", saves)
         End Try
     End Sub
 
     <Fact>
     Public Sub InDemoModeTheSixthSaveOnShowsTheDemoMessageAndStoresDemoValues()
         Dim f As Form1 = TheProgram.Main()
-        Dim saves As Object = BlockCtr.GetValue(f)
-        BlockCtr.SetValue(f, 4)
+        Dim saves As Object = Ui.Field(f, "BlockCtr")
+        Ui.SetField(f, "BlockCtr", 4)
         Try
             Assert.Empty(Save(f, "1 kg"))
             Assert.Equal("1 kg", LastRow(f)("Rx1"))
@@ -211,7 +208,7 @@ Public Class MainWindowTests
                        f.TextBoxX_F1.Text = ""
                        f.TextBoxX_F2.Text = ""
                    End Sub)
-            BlockCtr.SetValue(f, saves)
+            Ui.SetField(f, "BlockCtr", saves)
         End Try
     End Sub
 
@@ -230,8 +227,8 @@ Public Class MainWindowTests
     <Fact>
     Public Sub TheNavigatorMovesThroughTheRowsAndResizeFitsTheColumns()
         Dim f As Form1 = TheProgram.Main()
-        Dim saves As Object = BlockCtr.GetValue(f)
-        BlockCtr.SetValue(f, 0)
+        Dim saves As Object = Ui.Field(f, "BlockCtr")
+        Ui.SetField(f, "BlockCtr", 0)
         Try
             For Each weight In {"1 kg", "2 kg", "3 kg"}
                 Save(f, weight)
@@ -258,7 +255,7 @@ Public Class MainWindowTests
             Ui.Run(Sub() Ui.ClickMenu(f.BindingNavigatorEx1, "Resize"))
             Assert.True(Ui.Run(Function() f.DataGridViewX1.Columns("TimeStamp").Width) > 50)
         Finally
-            BlockCtr.SetValue(f, saves)
+            Ui.SetField(f, "BlockCtr", saves)
         End Try
     End Sub
 

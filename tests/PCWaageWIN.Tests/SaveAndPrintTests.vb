@@ -48,10 +48,10 @@ Public Class SaveTests
             Dim dataFile As String = Path.Combine(TheProgram.Folder, "DATA.xml")
             IO.File.Delete(dataFile)
             seen = Ui.Answering(Sub()
-                                    Dim counter As Object = Field(f, "ReadCtr")
-                                    SetField(f, "ReadCtr", 1)
+                                    Dim counter As Object = Ui.Field(f, "ReadCtr")
+                                    Ui.SetField(f, "ReadCtr", 1)
                                     f.Close()
-                                    SetField(f, "ReadCtr", counter)
+                                    Ui.SetField(f, "ReadCtr", counter)
                                 End Sub)
             Assert.Contains("Data saved in: DATA.xml", seen(0))
             Assert.Contains("xml-row", F1Values(dataFile))
@@ -101,14 +101,6 @@ Public Class SaveTests
         saved.ReadXml(file)
         Return saved.Tables("Table1").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("F1"))).ToList()
     End Function
-
-    Friend Shared Function Field(ByVal target As Object, ByVal name As String) As Object
-        Return target.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(target)
-    End Function
-
-    Private Shared Sub SetField(ByVal target As Object, ByVal name As String, ByVal value As Object)
-        target.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(target, value)
-    End Sub
 End Class
 
 ''' <summary>
@@ -125,7 +117,7 @@ Public Class PrintTests
         Dim shown = Ui.Run(Function() SaveTests.ShowAllBut(f, "F5"))
         Try
             Assert.True(Pages(f) > 1)
-            Assert.Equal(Ui.Run(Function() f.BindingSource1.Count), CInt(SaveTests.Field(f, "nRowPos")))
+            Assert.Equal(Ui.Run(Function() f.BindingSource1.Count), CInt(Ui.Field(f, "nRowPos")))
             Ui.Answering(Sub() Ui.ClickMenu(f.Bar2, "Data", "Table Print Preview"), Answers.Preview(f))
             Ui.Run(Sub()
                        Dim visible = f.DataGridViewX1.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible)

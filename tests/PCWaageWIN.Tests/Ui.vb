@@ -91,6 +91,15 @@ Public NotInheritable Class Ui
         Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, args)
     End Function
 
+    ''' <summary>Reads a private field of a form, such as its counters.</summary>
+    Public Shared Function Field(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
+    End Function
+
+    Public Shared Sub SetField(ByVal target As Object, ByVal name As String, ByVal value As Object)
+        target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(target, value)
+    End Sub
+
     ''' <summary>Clicks a menu item of a bar by the texts a user reads on the way to it.</summary>
     Public Shared Sub ClickMenu(ByVal bar As Control, ByVal ParamArray path() As String)
         Dim items As ToolStripItemCollection = bar.Controls.OfType(Of ToolStrip)().First().Items
