@@ -572,10 +572,11 @@ Partial Public Class Form1
     Private Sub BTRequestData_Click(sender As Object, e As EventArgs) Handles BTRequestData.Click
         'WaageDataRequest
         Dim fi As New System.IO.FileInfo(FileNameWaageOn)
-        Dim nFileLen As Long = fi.Length
-        Dim nBytes As Byte() = New Byte(CInt(nFileLen)) {}
+        Dim nBytes As Byte()
 
         Try
+            Dim nFileLen As Long = fi.Length
+            nBytes = New Byte(CInt(nFileLen)) {}
             Dim _eFile As New System.IO.FileStream(FileNameWaageOn, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim _eBRead As New BinaryReader(_eFile)
             ' ReadBytes returns a new array of the bytes actually read. It replaces the presized

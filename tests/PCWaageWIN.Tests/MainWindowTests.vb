@@ -5,7 +5,7 @@ Imports System.Net.Sockets
 
 ''' <summary>
 ''' The main window's jobs: readings from a scale over TCP, saving them as rows, the clear buttons
-''' of F1 to F5, the table's navigator and Software > Exit.
+''' of F1 to F5, the table's navigator, Get Data and Software > Exit.
 ''' </summary>
 Public Class MainWindowTests
 
@@ -256,6 +256,25 @@ Public Class MainWindowTests
             Assert.True(Ui.Run(Function() f.DataGridViewX1.Columns("TimeStamp").Width) > 50)
         Finally
             Ui.SetField(f, "BlockCtr", saves)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GetDataSendsTheShippedRequestFileAndAMissingFileShowsTheSendError()
+        Dim f As Form1 = TheProgram.Main()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Form1.FileNameWaageOn), Form1.FileNameWaageOn, True)
+        PC_Waage_WIN.My.Settings.RequestMode = True
+        Try
+            Ui.Run(Sub() UpdateFieldText())
+            Assert.True(Ui.Run(Function() f.BTRequestData.Visible))
+            Assert.Empty(Ui.Answering(Sub() f.BTRequestData.PerformClick()))
+            File.Delete(Form1.FileNameWaageOn)
+            Dim seen = Ui.Answering(Sub() f.BTRequestData.PerformClick())
+            Assert.StartsWith("ERROR Sendung Start Sequence|", seen.Single())
+            Assert.True(Ui.Run(Function() f.Visible))
+        Finally
+            PC_Waage_WIN.My.Settings.RequestMode = False
+            Ui.Run(Sub() UpdateFieldText())
         End Try
     End Sub
 
