@@ -108,9 +108,10 @@ Module AE_Secure
 
         Dim objFileIn As New FileStream(sSource, FileMode.Open)
 
-        Dim objFileOut As New FileStream(sTarget, FileMode.Create)
+        Dim objFileOut As FileStream = Nothing
 
         Try
+            objFileOut = New FileStream(sTarget, FileMode.Create)
 
             Dim objProvider As New _
             System.Security.Cryptography.MD5CryptoServiceProvider
@@ -168,7 +169,7 @@ Module AE_Secure
         Catch
 
             objFileIn.Close()
-            objFileOut.Close()
+            If objFileOut IsNot Nothing Then objFileOut.Close()
 
             Return False
         End Try
@@ -185,10 +186,11 @@ Module AE_Secure
         Dim lngBytesProcessed As Long = 0
 
         Dim objFileIn As New FileStream(sSource, FileMode.Open)
-        Dim objFileOut As New FileStream(sTarget, FileMode.Create)
+        Dim objFileOut As FileStream = Nothing
 
 
         Try
+            objFileOut = New FileStream(sTarget, FileMode.Create)
 
             Dim objProvider As New _
             System.Security.Cryptography.MD5CryptoServiceProvider
@@ -249,7 +251,7 @@ Module AE_Secure
 
             ' Close open objects even if there was an exception:
 
-            objFileOut.Close()
+            If objFileOut IsNot Nothing Then objFileOut.Close()
             objFileIn.Close()
 
             Return False

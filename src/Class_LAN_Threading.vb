@@ -4,6 +4,7 @@ Public Class Class_LAN_Threading
     Sub Start1()
         MsgBox("Oh. Das hätte wohl nicht passieren dürfen!")
         Mythread = New System.Threading.Thread(AddressOf listenerLoop)
+        Mythread.IsBackground = True
         'wie wärs mit start
         Mythread.Start()
     End Sub
@@ -20,19 +21,26 @@ Public Class Class_LAN_Threading
 
     Protected Sub listenerLoop()
         Dim myTcp As New System.Net.Sockets.TcpClient()
-        '   gehen wir mal 
-        myTcp.Connect(Form1._HostIp, Form1._HostPort)
-        Dim Daten2 As String
-        Dim myStream As System.Net.Sockets.NetworkStream = myTcp.GetStream
-        Dim Data(myTcp.ReceiveBufferSize) As Byte
-        While True
-            myStream.Read(Data, 0, myTcp.ReceiveBufferSize)
-            Daten2 = System.Text.Encoding.ASCII.GetString(Data)
-            Array.Clear(Data, 0, myTcp.ReceiveBufferSize)
-            'abkopieren
-            _MainData = Daten2
-            System.Threading.Thread.Sleep(1000)
-        End While
+        Try
+            '   gehen wir mal 
+            myTcp.Connect(Form1._HostIp, Form1._HostPort)
+            Dim Daten2 As String
+            Dim myStream As System.Net.Sockets.NetworkStream = myTcp.GetStream
+            Dim Data(myTcp.ReceiveBufferSize) As Byte
+            While True
+                Dim count As Integer = myStream.Read(Data, 0, myTcp.ReceiveBufferSize)
+                If count = 0 Then Exit While
+                Daten2 = System.Text.Encoding.ASCII.GetString(Data, 0, count)
+                Array.Clear(Data, 0, myTcp.ReceiveBufferSize)
+                'abkopieren
+                _MainData = Daten2
+                System.Threading.Thread.Sleep(1000)
+            End While
+        Catch ex As Exception When Not TypeOf ex Is System.Threading.ThreadAbortException
+            MsgBox(ex.Message)
+        Finally
+            myTcp.Close()
+        End Try
 
     End Sub
 End Class

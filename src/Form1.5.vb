@@ -291,18 +291,19 @@ Partial Public Class Form1
     '###################################################################################
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer_COM.Tick
         '################################################################
-        Process_ReceivedData(gbWeight1)
-        ' The timer consumes gbWeight1 and then clears it, so each received chunk is processed and
-        ' shown once. The viewer gets the raw text, not the filtered value.
-        TextBoxX_DataViewer.Text = TextBoxX_DataViewer.Text & gbWeight1
-        gbWeight1 = ""
+        ' The timer takes gbWeight1 and clears it in one step, so each received chunk is processed
+        ' and shown once, and a chunk that arrives meanwhile waits for the next tick. The viewer
+        ' gets the raw text, not the filtered value.
+        Dim received As String = Threading.Interlocked.Exchange(gbWeight1, "")
+        Process_ReceivedData(received)
+        TextBoxX_DataViewer.Text = TextBoxX_DataViewer.Text & received
     End Sub
 
     Private Sub Timer_LAN_Tick(sender As Object, e As EventArgs) Handles Timer_LAN.Tick
         '################################################################
-        Process_ReceivedData(gbWeight1)
-        TextBoxX_DataViewer.Text = TextBoxX_DataViewer.Text & gbWeight1
-        gbWeight1 = ""
+        Dim received As String = Threading.Interlocked.Exchange(gbWeight1, "")
+        Process_ReceivedData(received)
+        TextBoxX_DataViewer.Text = TextBoxX_DataViewer.Text & received
     End Sub
 
     Private Sub Process_ReceivedData(ByVal myData As String)
@@ -374,7 +375,7 @@ Partial Public Class Form1
                 End If
             Next
             If SpeicherPositionNr <= 0 Then Exit Sub
-            myData = New String(MyArrayZiffern)
+            myData = New String(MyArrayZiffern, 0, SpeicherPositionNr)
         End If
 
         '################################################################################
@@ -399,7 +400,7 @@ Partial Public Class Form1
                 End If
             Next
             If SpeicherPositionNr <= 0 Then Exit Sub
-            myData = New String(MyArrayZiffern)
+            myData = New String(MyArrayZiffern, 0, SpeicherPositionNr)
         End If
 
         '################################################################################

@@ -17,9 +17,10 @@ Partial Public Class Form1
 
 #Region "TCP-Download"
     ''' <summary>
-    ''' Connects to _HostIp:_HostPort and reads in an endless loop. It leaves only through an
-    ''' exception, such as a dropped connection, and that message is shown only in debug mode. On
-    ''' each pass gbWeight1 is replaced by the latest buffer contents.
+    ''' Connects to _HostIp:_HostPort and reads in a loop. It leaves when the scale closes the
+    ''' connection or through an exception, such as a dropped connection, whose message is shown
+    ''' only in debug mode; the connection is then closed. On each pass gbWeight1 is replaced by
+    ''' the bytes received.
     ''' </summary>
     Private Sub TCPDownload()
         Dim tcpClient1 As New System.Net.Sockets.TcpClient()
@@ -31,12 +32,10 @@ Partial Public Class Form1
             ' bytes. The read never fills the last byte, so it stays zero.
             Dim bytes As Byte() = New Byte(tcpClient1.ReceiveBufferSize) {}
             While True
-                networkStream.Read(bytes, 0, CInt(tcpClient1.ReceiveBufferSize))
-                ' The whole buffer is decoded, not just the bytes received. The string therefore
-                ' always has the buffer's length, with Chr(0) characters after the data.
-                tmpgbWeight1 = System.Text.Encoding.ASCII.GetString(bytes)
-                ' Clearing after decoding stops a shorter message from keeping the tail of the
-                ' previous one.
+                ' Read returns 0 once the scale has closed the connection.
+                Dim received As Integer = networkStream.Read(bytes, 0, CInt(tcpClient1.ReceiveBufferSize))
+                If received = 0 Then Exit While
+                tmpgbWeight1 = System.Text.Encoding.ASCII.GetString(bytes, 0, received)
                 Array.Clear(bytes, 0, CInt(tcpClient1.ReceiveBufferSize))
                 gbWeight1 = tmpgbWeight1
                 ' While the thread sleeps, incoming data waits in the socket, so a later read can
@@ -48,6 +47,8 @@ Partial Public Class Form1
             If BT_DebugMode.Checked Then
                 MessageBox.Show(ex.Message)
             End If
+        Finally
+            tcpClient1.Close()
         End Try
 
     End Sub 'TCPDownload
@@ -96,6 +97,7 @@ Partial Public Class Form1
             .Document = PrintDocument1
             .WindowState = FormWindowState.Maximized
             .ShowDialog()
+            .Dispose()
         End With
 
     End Sub
@@ -265,7 +267,7 @@ Partial Public Class Form1
 
             ' A row that would cross the bottom margin is not drawn. nRowPos stays unchanged, so
             ' that row opens the next page.
-            If CShort(yPos + RowHeight) >= e.MarginBounds.Height + e.MarginBounds.Top Then
+            If CShort(yPos + 2 * RowHeight) > e.MarginBounds.Height + e.MarginBounds.Top Then
                 ' dRowCounter is local, so it counts only the rows drawn on this page.
                 DrawFooter(e, dRowCounter, False)
                 NewPage = True
@@ -368,7 +370,7 @@ Partial Public Class Form1
 
         ' Footer lines are drawn below the bottom margin: the name and date 25 lower, the centred
         ' page info 40 lower.
-        e.Graphics.DrawString(DruckUserName, DruckQuelleDGV.Font, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(sPageInfo, DruckQuelleDGV.Font, e.MarginBounds.Width).Width)), CSng(e.MarginBounds.Top + e.MarginBounds.Height + 25))
+        e.Graphics.DrawString(DruckUserName, DruckQuelleDGV.Font, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(DruckUserName, DruckQuelleDGV.Font, e.MarginBounds.Width).Width)), CSng(e.MarginBounds.Top + e.MarginBounds.Height + 25))
         e.Graphics.DrawString(Now.ToLongDateString & " " & Now.ToShortTimeString, DruckQuelleDGV.Font, Brushes.Black, CSng(e.MarginBounds.Left), CSng(e.MarginBounds.Top + e.MarginBounds.Height + 25))
         e.Graphics.DrawString(sPageInfo, DruckQuelleDGV.Font, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(sPageInfo, DruckQuelleDGV.Font, e.MarginBounds.Width).Width) / 2), CSng(e.MarginBounds.Top + e.MarginBounds.Height + 40))
     End Sub

@@ -71,13 +71,22 @@ Public Class MainWindowTests
                 Assert.Equal((count + 1).ToString(), Ui.Run(Function() counter.Text))
                 Assert.EndsWith("ST,GS, 12.50kg", Ui.Run(Function() f.TextBoxX_DataViewer.Text))
                 Assert.Equal("ST,GS, 12.50kg", LastRow(f)("Rx1"))
-                Assert.EndsWith(":ST,GS, 12.50kg", File.ReadAllText(Class1.LogFile))
+                Assert.EndsWith(":ST,GS, 12.50kg", File.ReadAllText(Class1.LogFile), StringComparison.Ordinal)
 
                 Ui.Run(Sub() Ui.CallPrivate(f.SwitchButton2, "OnClick", EventArgs.Empty))
                 Assert.Equal("OFFLINE", Ui.Run(Function() f.LB_Status.Text))
                 scale.ReceiveTimeout = 5000
                 Assert.Equal(0, scale.GetStream().Read(reading, 0, reading.Length))
             End Using
+            ' A scale that closes the connection sends no further reading.
+            Ui.Run(Sub() Ui.CallPrivate(f.SwitchButton2, "OnClick", EventArgs.Empty))
+            accepting = listener.AcceptTcpClientAsync()
+            Assert.True(accepting.Wait(10000), "the program did not connect again")
+            accepting.Result.Close()
+            Threading.Thread.Sleep(1000)
+            Assert.False(Form1.Thread_TCPCommunication.IsAlive)
+            Assert.Equal(rows + 1, Ui.Run(Function() f.BindingSource1.Count))
+            Assert.Equal((count + 1).ToString(), Ui.Run(Function() counter.Text))
         Finally
             listener.Stop()
             Ui.Run(Sub()
