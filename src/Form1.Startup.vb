@@ -1,6 +1,8 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+#Region "Deklaration"
+
     Public Shared vbSTX As Object = 2
     Public Shared vbETX As Object = 3
     Public Shared vbEOT As Object = 4
@@ -71,6 +73,8 @@ Partial Public Class Form1
     Public Shared SKUField1 As String = ""
     Public Shared SKUField2 As String = ""
     Public Shared ModeZenrizo14To13Mask As Boolean = False
+
+#End Region
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
