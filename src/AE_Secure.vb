@@ -75,16 +75,16 @@ Module AE_Secure
     End Function
 
 
-    Public Sub SetDataSet(ByVal file__1 As String, ByVal ds As DataSet, ByVal key As String)
+    Public Sub SetDataSet(ByVal fileName As String, ByVal ds As DataSet, ByVal key As String)
 
         Dim rdj As Rijndael = Rijndael.Create()
         rdj.IV = (System.Text.Encoding.ASCII.GetBytes("qwert".PadRight(16, ChrW(&H78))))
         rdj.Key = (System.Text.Encoding.ASCII.GetBytes(key.PadRight(16, ChrW(&H78))))
         rdj.Padding = PaddingMode.Zeros
 
-        File.Delete(file__1)
+        File.Delete(fileName)
 
-        Using fs As New FileStream(file__1, FileMode.OpenOrCreate)
+        Using fs As New FileStream(fileName, FileMode.OpenOrCreate)
 
             Using cryptoStream As New CryptoStream(fs, rdj.CreateEncryptor(), _
             CryptoStreamMode.Write)

@@ -377,9 +377,9 @@ Partial Public Class Form1
 
 
     Private Sub BT_StartSql_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_StartSql.Click
-        Dim Form11 As New Form_SQL1
-        Form11.Text = BT_StartSql.Text
-        Form11.ShowDialog()
+        Dim frm As New Form_SQL1
+        frm.Text = BT_StartSql.Text
+        frm.ShowDialog()
     End Sub
 
     Private Sub BT_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Exit.Click
@@ -388,10 +388,10 @@ Partial Public Class Form1
 
     Private Sub BT_User_Click(sender As Object, e As EventArgs) Handles BT_User.Click
         Dim myResult_User As String
-        Dim Form1 As New Form_Input_Box
-        Form1.TextBox1.Text = UserName
-        myResult_User = Form1.start("User:")
-        If Form1.DialogResult = Windows.Forms.DialogResult.OK Then
+        Dim fpInputBox As New Form_Input_Box
+        fpInputBox.TextBox1.Text = UserName
+        myResult_User = fpInputBox.start("User:")
+        If fpInputBox.DialogResult = Windows.Forms.DialogResult.OK Then
             UserName = myResult_User
         End If
     End Sub
@@ -481,8 +481,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub BT_Info_Click(sender As Object, e As EventArgs) Handles BT_Info.Click
-        Dim Form1 As New FormAbout
-        Form1.ShowDialog()
+        Dim frm As New FormAbout
+        frm.ShowDialog()
     End Sub
 
     Private Sub SwitchButton1_ValueChanged(sender As Object, e As EventArgs) Handles SwitchButton1.ValueChanged

@@ -287,9 +287,9 @@ Partial Public Class Form1
     End Sub
 
     '###################################################################################
-    '	Timer1_Tick
+    '	Timer_COM_Tick
     '###################################################################################
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer_COM.Tick
+    Private Sub Timer_COM_Tick(sender As Object, e As EventArgs) Handles Timer_COM.Tick
         '################################################################
         ' The timer takes gbWeight1 and clears it in one step, so each received chunk is processed
         ' and shown once, and a chunk that arrives meanwhile waits for the next tick. The viewer
@@ -308,8 +308,8 @@ Partial Public Class Form1
 
     Private Sub Process_ReceivedData(ByVal myData As String)
 
-        Dim ByteDatenzahl As Integer
-        Dim PosMax As Integer
+        Dim PosStart As Integer
+        Dim PosEnd As Integer
 
         ' Ticks with no data end here, so they neither count a reading nor trigger a save.
         If String.IsNullOrEmpty(myData) Then Exit Sub
@@ -326,16 +326,16 @@ Partial Public Class Form1
             Try
                 Dim myByteArray(myData.Length) As Byte
                 myByteArray = StringToByteArray(myData)
-                ByteDatenzahl = GetBytePos(myByteArray, _StartChar)
-                PosMax = GetBytePos(myByteArray, _EndChar)
+                PosStart = GetBytePos(myByteArray, _StartChar)
+                PosEnd = GetBytePos(myByteArray, _EndChar)
                 ' The reading is cut only when the start byte occurs and the end byte lies after
                 ' it; otherwise it is dropped. Only the first match of each byte counts, and both
                 ' delimiters are kept: start at 2 and end at 9 gives Substring(2, 8).
-                If ByteDatenzahl < 0 Or PosMax <= ByteDatenzahl Then
+                If PosStart < 0 Or PosEnd <= PosStart Then
                     Exit Sub
                 End If
                 '############## Ausschneiden ######################
-                myData = myData.Substring(ByteDatenzahl, PosMax - ByteDatenzahl + 1)
+                myData = myData.Substring(PosStart, PosEnd - PosStart + 1)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "ERROR START END Filter", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -438,7 +438,7 @@ Partial Public Class Form1
 
 #Region "Daten SaveWhenSendCommando"
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles ButtonX_Save.Click
+    Private Sub ButtonX_Save_Click(sender As Object, e As EventArgs) Handles ButtonX_Save.Click
         '##########################################################
         'BTN_Save_Click Manuel Save
         '##########################################################

@@ -249,10 +249,10 @@ Partial Public Class Form3_Setup
     ''' all changes.
     ''' </summary>
     Private Sub Form3_Setup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        'data saved with button1 click
+        'data saved with ButtonX3 click
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
+    Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
 
         Form1._DeviceConnectionCOM = TB_Com.Text
         Form1._DeviceConnectionTCP = TB_TCP.Text
@@ -263,18 +263,18 @@ Partial Public Class Form3_Setup
         My.Settings.COMData = Integer.Parse(ComboBoxData.Text)
         My.Settings.COMStop = Integer.Parse(ComboBoxStop.Text)
 
-        Dim myBarity As Integer
-        ' Unrecognised parity text leaves myBarity at 0, so None is stored.
+        Dim myParity As Integer
+        ' Unrecognised parity text leaves myParity at 0, so None is stored.
         Select Case ComboBoxParity.Text
             Case "None"
-                myBarity = 0
+                myParity = 0
             Case "Odd"
-                myBarity = 1
+                myParity = 1
             Case "Even"
-                myBarity = 2
+                myParity = 2
 
         End Select
-        My.Settings.COMParity = myBarity
+        My.Settings.COMParity = myParity
 
         My.Settings.RTS_DTR_Control = CheckBoxRtsDtrControl.Checked
         My.Settings.RequestMode = CheckBoxRequestStringOn.Checked

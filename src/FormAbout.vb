@@ -30,7 +30,7 @@ Public Class FormAbout
 
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX_ESC.Click
+    Private Sub ButtonX_ESC_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX_ESC.Click
         Me.Close()
     End Sub
 

@@ -61,10 +61,10 @@ Module Module1
     End Function
 
     Public Function GetSingleValueFromSQL(ByVal SelectCommand As String) As String
-        Dim daHis As New SqlDataAdapter(SelectCommand, Form1.SQLConnectionstringNeu)
+        Dim da As New SqlDataAdapter(SelectCommand, Form1.SQLConnectionstringNeu)
         Dim DataTable1 As New DataTable
         Try
-            daHis.Fill(DataTable1)
+            da.Fill(DataTable1)
         Catch Ex As Exception
             MessageBox.Show(Ex.Message, "ERROR GetSingleValueFromSQL", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return -1
