@@ -24,16 +24,14 @@ Public Class Class_LAN_Threading
         Try
             '   gehen wir mal 
             myTcp.Connect(Form1._HostIp, Form1._HostPort)
-            Dim Daten2 As String
             Dim myStream As System.Net.Sockets.NetworkStream = myTcp.GetStream
             Dim Data(myTcp.ReceiveBufferSize) As Byte
             While True
                 Dim count As Integer = myStream.Read(Data, 0, myTcp.ReceiveBufferSize)
                 If count = 0 Then Exit While
-                Daten2 = System.Text.Encoding.ASCII.GetString(Data, 0, count)
-                Array.Clear(Data, 0, myTcp.ReceiveBufferSize)
                 'abkopieren
-                _MainData = Daten2
+                _MainData = System.Text.Encoding.ASCII.GetString(Data, 0, count)
+                Array.Clear(Data, 0, myTcp.ReceiveBufferSize)
                 System.Threading.Thread.Sleep(1000)
             End While
         Catch ex As Exception When Not TypeOf ex Is System.Threading.ThreadAbortException

@@ -26,12 +26,12 @@ Partial Public Class Form1
         If SplitValue(0).ToUpper = "RS232" Then 'RS232 aktiv
             Try
                 SerialPort1 = New SerialPort(SplitValue(1))
-                SerialPort1.BaudRate = CInt((SplitValue(2)))
-                SerialPort1.DataBits = CInt((SplitValue(3)))
-                SerialPort1.StopBits = CInt((SplitValue(4)))
+                SerialPort1.BaudRate = CInt(SplitValue(2))
+                SerialPort1.DataBits = CInt(SplitValue(3))
+                SerialPort1.StopBits = CInt(SplitValue(4))
                 ' Any parity text other than none/odd/even leaves LPar at its default,
                 ' Parity.None.
-                Select Case (SplitValue(5).ToLower)
+                Select Case SplitValue(5).ToLower
                     Case "none"
                         LPar = Parity.None
                     Case "odd"
@@ -44,7 +44,7 @@ Partial Public Class Form1
                 SerialPort1.ReceivedBytesThreshold = 2
                 SerialPort1.Open()
             Catch Exc As Exception
-                MessageBox.Show((Exc.Message), t_Fehlercomport, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(Exc.Message, t_Fehlercomport, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             ' This runs even after a failed open. The UI switches to active only if the port
@@ -77,7 +77,7 @@ Partial Public Class Form1
                 TBWeight1.BackColor = Drawing.Color.Gold
                 LB_Status.BackColor = Drawing.Color.Green
             Catch Exc As Exception
-                MessageBox.Show((Exc.Message), "**ERROR** TCP Verbindung öffnen", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(Exc.Message, "**ERROR** TCP Verbindung öffnen", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -139,11 +139,9 @@ Partial Public Class Form1
                     ItemNo = Zenrizo14To13Mask(ItemNo)
                 End If
                 SQL_Selection = "Select " & SQLWiegelisteF1 & "," & SQLWiegelisteF2 & "," & SQLWiegelisteF3
-                Dim myField1 As String
-                myField1 = SQLWiegelisteF1
                 ' Single quotes are doubled so the value stays one SQL literal, e.g. O'B ->
                 ' 'O''B'.
-                SQL_Filter = myField1 & " = " & "'" & ItemNo.Replace("'", "''") & "'"
+                SQL_Filter = SQLWiegelisteF1 & " = " & "'" & ItemNo.Replace("'", "''") & "'"
                 SQL_DatabaseReadSelection(SQL_Selection, TB_SQLWiegelisteTableName.Text, SQL_Filter, DS1, _DataTableSQLWiegeliste)
                 BindingSource_SQLWiegelist.DataSource = DS1.Tables(_DataTableSQLWiegeliste)
                 BindingSource_SQLWiegelist.MoveFirst()

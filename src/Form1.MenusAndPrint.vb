@@ -27,17 +27,15 @@ Partial Public Class Form1
         Try
             tcpClient1.Connect(_HostIp, _HostPort)
             networkStream = tcpClient1.GetStream()
-            Dim tmpgbWeight1 As String
             ' A VB array bound is the upper index, so this buffer holds ReceiveBufferSize + 1
             ' bytes. The read never fills the last byte, so it stays zero.
             Dim bytes As Byte() = New Byte(tcpClient1.ReceiveBufferSize) {}
             While True
                 ' Read returns 0 once the scale has closed the connection.
-                Dim received As Integer = networkStream.Read(bytes, 0, CInt(tcpClient1.ReceiveBufferSize))
+                Dim received As Integer = networkStream.Read(bytes, 0, tcpClient1.ReceiveBufferSize)
                 If received = 0 Then Exit While
-                tmpgbWeight1 = System.Text.Encoding.ASCII.GetString(bytes, 0, received)
-                Array.Clear(bytes, 0, CInt(tcpClient1.ReceiveBufferSize))
-                gbWeight1 = tmpgbWeight1
+                gbWeight1 = System.Text.Encoding.ASCII.GetString(bytes, 0, received)
+                Array.Clear(bytes, 0, tcpClient1.ReceiveBufferSize)
                 ' While the thread sleeps, incoming data waits in the socket, so a later read can
                 ' return several messages at once.
                 Threading.Thread.Sleep(_TcpThreadSleep)
@@ -240,7 +238,7 @@ Partial Public Class Form1
             xColStartPos.Clear()
             xColWidth.Clear()
             xColType.Clear()
-            RowHeight = CShort(0)
+            RowHeight = 0
             Dim ColWidth As Short
             For Each dgvColObj As DataGridViewColumn In DruckQuelleDGV.Columns
                 ' The two nTotalWidth factors cancel, so colRatio equals the column width.

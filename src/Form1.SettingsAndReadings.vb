@@ -324,8 +324,7 @@ Partial Public Class Form1
         '###########################################################################################
         If _StartEndFilter = True Then  'Start Ende Mode
             Try
-                Dim myByteArray(myData.Length) As Byte
-                myByteArray = StringToByteArray(myData)
+                Dim myByteArray() As Byte = StringToByteArray(myData)
                 PosStart = GetBytePos(myByteArray, _StartChar)
                 PosEnd = GetBytePos(myByteArray, _EndChar)
                 ' The reading is cut only when the start byte occurs and the end byte lies after
@@ -408,7 +407,6 @@ Partial Public Class Form1
         '################################################################################
 
         TBWeight1.Text = myData
-        myData = ""
         ReadCtr += 1
         LabelRead.Text = ReadCtr.ToString
         Beep()
@@ -577,11 +575,8 @@ Partial Public Class Form1
 
         Try
             Dim nFileLen As Long = fi.Length
-            nBytes = New Byte(CInt(nFileLen)) {}
             Dim _eFile As New System.IO.FileStream(FileNameWaageOn, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim _eBRead As New BinaryReader(_eFile)
-            ' ReadBytes returns a new array of the bytes actually read. It replaces the presized
-            ' buffer, so the request sent has the file's exact length.
             nBytes = _eBRead.ReadBytes(CInt(nFileLen))
             _eBRead.Close()
             _eFile.Close()

@@ -55,10 +55,9 @@ Partial Public Class Form3_Setup
 
 
         'COM port
-        Dim i As Integer
         Dim s As String
         Dim ports As String() = IO.Ports.SerialPort.GetPortNames
-        ListBox1.Items.AddRange(IO.Ports.SerialPort.GetPortNames)
+        ListBox1.Items.AddRange(ports)
 
         ' With no serial ports, the serial groups and the COM OK button are disabled, so no port
         ' settings can be picked.
@@ -87,7 +86,6 @@ Partial Public Class Form3_Setup
         End If
 
         'Serial Port Speed
-        i = My.Settings.COMSpeed
         ComboBoxSpeed.Text = My.Settings.COMSpeed.ToString
 
         ComboBoxData.Text = My.Settings.COMData.ToString

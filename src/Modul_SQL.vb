@@ -32,8 +32,6 @@ Module Modul_SQL
 
                 conn.Open()
 
-                Dim da As New SqlDataAdapter
-
                 ' Each configured field name adds its column and its placeholder in the same step,
                 ' so both lists stay in matching order. A field with an empty name is left out of
                 ' the insert.
@@ -158,8 +156,6 @@ Module Modul_SQL
             Try
 
                 conn.Open()
-
-                Dim da As New SqlDataAdapter
 
                 ' Unlike the other function, this one does not skip empty field names, so all six
                 ' must be configured. Columns must stay in the same order as the placeholders.

@@ -45,11 +45,9 @@ Module Module1
     Public Function SQL_DatabaseReadSelection2(ByVal SelectCommand As String, ByVal myDS1 As DataSet, ByVal myTableName As String) As Boolean
         If Form1.OpenMode = Form1.OpenSql Then
             Form1.DS1.Clear()
-            Dim Leseindex As String = SelectCommand
+            If Form1.BT_DebugMode.Checked Then MsgBox(SelectCommand)
 
-            If Form1.BT_DebugMode.Checked Then MsgBox(Leseindex)
-
-            Dim da As New SqlDataAdapter(Leseindex, Form1.SQLConnectionstringNeu)
+            Dim da As New SqlDataAdapter(SelectCommand, Form1.SQLConnectionstringNeu)
             Try
                 da.Fill(myDS1.Tables(myTableName))
             Catch Ex As Exception
@@ -82,9 +80,7 @@ Module Module1
 
 #Region "Layout-Control bei Dammenwechsel"
     Public Sub LayoutControlOnOff(ByVal ColString As String, ByVal LokLabel As Label, ByVal LokTb As TextBox)
-        Dim tmp As Boolean
-        tmp = Form1.DataGridViewX1.Columns(ColString).Visible
-        If tmp Then
+        If Form1.DataGridViewX1.Columns(ColString).Visible Then
             LokLabel.Text = Form1.DataGridViewX1.Columns(ColString).HeaderText
             LokLabel.Visible = True
             LokTb.Visible = True
@@ -99,9 +95,7 @@ Module Module1
 #Region "Save if Coluyhmn Exist"
 
     Public Sub SaveValuesIfColExist(ByVal ColString As String, ByVal myAdv As System.Data.DataRowView, ByVal DestString As String, ByVal xValue As String)
-        Dim tmp As Boolean
-        tmp = Form1.DataGridViewX1.Columns(ColString).Visible
-        If (tmp) Then
+        If Form1.DataGridViewX1.Columns(ColString).Visible Then
             myAdv(DestString) = xValue
         End If
     End Sub
@@ -174,7 +168,6 @@ Module Module1
 #Region "Save to CSV/XLS File"
 
     Public Sub Save2XLSFile(ByVal xTrennzeichen As Char)
-        Dim sms As Char = xTrennzeichen
         If Form1.BindingSource1.Count <= 0 Then
             Exit Sub
         End If
@@ -197,10 +190,10 @@ Module Module1
         For Each ro As DataGridViewRow In Form1.DataGridViewX1.Rows
             For Each c As DataGridViewCell In ro.Cells
                 If c.Visible Then
-                    xString = xString + c.Value.ToString + sms
+                    xString = xString + c.Value.ToString + xTrennzeichen
                 End If
             Next
-            xString = xString.TrimEnd(sms)
+            xString = xString.TrimEnd(xTrennzeichen)
             writer.WriteLine(xString)
             xString = ""
         Next
@@ -209,8 +202,6 @@ Module Module1
 
         Form1.Cursor = Cursors.Default
         MessageBox.Show(Class1.t_xlsspeichern & vbCrLf & xFile, Form1.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-
-        writer.Close()
 
     End Sub
 
@@ -296,15 +287,10 @@ Module Module1
                 myComPort.DtrEnable = False
                 myComPort.RtsEnable = True
             End If
-            Dim ff As Integer = My.Settings.RequestModeNulByte
-            If ff > 0 Then
-                Dim ControlCode(0 To ff) As Byte
-                Dim Ax As Integer
-                For Ax = 0 To ff - 1
-                    ControlCode(Ax) = 0
-                Next
-
-                myComPort.Write(ControlCode, 0, ff)
+            Dim NulBytes As Integer = My.Settings.RequestModeNulByte
+            If NulBytes > 0 Then
+                Dim ControlCode(0 To NulBytes) As Byte
+                myComPort.Write(ControlCode, 0, NulBytes)
             End If
             myComPort.Write(xb, 0, xb.Length)
             If My.Settings.RTS_DTR_Control Then
@@ -315,13 +301,11 @@ Module Module1
     End Sub
 
     Public Function StringToByteArray(ByVal str As String) As Byte()
-        Dim Encoding1 As New System.Text.ASCIIEncoding()
-        Return Encoding1.GetBytes(str)
+        Return System.Text.Encoding.ASCII.GetBytes(str)
     End Function
 
     Public Function ByteArrayToString(ByVal arr As Byte()) As String
-        Dim Encoding1 As New System.Text.ASCIIEncoding()
-        Return Encoding1.GetString(arr)
+        Return System.Text.Encoding.ASCII.GetString(arr)
     End Function
 
 #End Region
