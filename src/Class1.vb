@@ -11,7 +11,7 @@ Public Class Class1
 
     '--------------------------------------------------------------------------Sprachlabel ändern, und die Variable Language hier üben!
     'EINSTELLUNG HIER=====================================================================WICHTIG==============================================================
-    Public Const t_language = 1
+    Public Const t_language = t_ENGLISH
 
     '------------------------------SQL Defaults
     Public Shared t_SQLWiegelisteTabelleStandard = "DATALOGHOST"

@@ -12,9 +12,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region "Variable definition public"
-    'TCP communication globals
-    'SQL globals
-    'Zenrizo SKU globals
 
 #End Region
 
@@ -152,7 +149,7 @@ Partial Public Class Form1
                     ' Mono raises no CurrentItemChanged when DS1.Clear empties the list; this raises
                     ' it, so the fields are cleared and the list is marked inactive.
                     BindingSource_SQLWiegelist.ResetCurrentItem()
-                    MessageBox.Show("Record not found in SQL Weight List" & vbCrLf & TB_SQLWiegelisteTableName.Text & _
+                    MessageBox.Show(t_DatensatzNichtinListe & vbCrLf & TB_SQLWiegelisteTableName.Text & _
                                     vbCrLf & SQL_Filter, sender.text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
                 ' The SKU lookup runs even when the weight list returned no row.
@@ -167,7 +164,7 @@ Partial Public Class Form1
                 End If
             End If
         Else
-            MessageBox.Show("SQL mode not active! Please try SQL connect first.", sender.text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(t_SQLModeNichtAktiv, sender.text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
     End Sub
 

@@ -452,7 +452,7 @@ Partial Public Class Form1
         Dim myResult_User As String = InputBox("User:", BT_ServiceReset.Text)
         ' The reset runs only when the typed name equals the current UserName.
         If myResult_User <> UserName Then
-            MessageBox.Show("Wrong User. Can not delete item!", "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show(Class1.t_Loeschen_Verweigert, "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             My.Settings.Reset()
         End If
@@ -461,7 +461,7 @@ Partial Public Class Form1
     Private Sub BT_ServiceDelIni_Click(sender As Object, e As EventArgs) Handles BT_ServiceDelIni.Click
         Dim myResult_User As String = InputBox("User:", BT_ServiceDelIni.Text)
         If myResult_User <> UserName Then
-            MessageBox.Show("Wrong User. Can not delete item!", "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show(Class1.t_Loeschen_Verweigert, "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             ' File.Delete raises no error if the file no longer exists.
             System.IO.File.Delete(gb_FileConfigName)
@@ -490,7 +490,7 @@ Partial Public Class Form1
             ' attempted.
             Case String.IsNullOrEmpty(_DeviceConnectionCOM)
                 SwitchButton1.Value = False
-                MessageBox.Show("Connection not configured! Please use Extras-Setup first.", SwitchButton1.OffText, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show(Class1.t_VerbindungNichtKonfiguriert, SwitchButton1.OffText, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Case Else
                 Select Case SwitchButton1.Value
                     Case False
@@ -506,7 +506,7 @@ Partial Public Class Form1
         Select Case True
             Case String.IsNullOrEmpty(_DeviceConnectionTCP)
                 SwitchButton2.Value = False
-                MessageBox.Show("Connection not configured! Please use Extras-Setup first.", SwitchButton2.OffText, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show(Class1.t_VerbindungNichtKonfiguriert, SwitchButton2.OffText, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Case Else
                 Select Case SwitchButton2.Value
                     Case False

@@ -78,9 +78,9 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
-        BT_Data.Text = "Data"
-        BT_PagePreview.Text = "Table Print Preview"
-        BT_TablePrint.Text = "Table Print"
+        BT_Data.Text = Class1.t_Daten
+        BT_PagePreview.Text = Class1.t_TabelleSeitenansicht
+        BT_TablePrint.Text = Class1.t_TabelleDrucken
 
         If IO.File.Exists(gb_FileConfigName) = False Then
             Try
@@ -109,8 +109,8 @@ Partial Public Class Form1
 
         GroupPanel1.Text = Class1.t_AddOnData
         SuperTabItem3.Text = "Mode3: SQL Weight List"
-        CheckBoxItem_SQLWiegelisteAktiv.Text = "SQL Weight List"
-        Label3_ArtTextHilfe.Text = "Please use item"
+        CheckBoxItem_SQLWiegelisteAktiv.Text = Class1.t_SQL_Wiegeliste
+        Label3_ArtTextHilfe.Text = Class1.t_Bitte_Artikel_verwiegen
 
         ' File.Exists returns False for a Nothing or empty path, so in that case the table stays
         ' empty.
@@ -159,7 +159,7 @@ Partial Public Class Form1
                 Case "START_RS232"
                     Dim Coms As String() = IO.Ports.SerialPort.GetPortNames
                     If Coms.Length = 0 Then
-                        MessageBox.Show("No Serial Ports Available!", para1, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show(Class1.t_NoSerialPorts, para1, MessageBoxButtons.OK, MessageBoxIcon.Error)
                         ' Close only requests closing, so the method is left here: the switch
                         ' below would show a further message that keeps the program open.
                         Close()

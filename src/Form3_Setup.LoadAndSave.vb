@@ -8,22 +8,22 @@ Partial Public Class Form3_Setup
     ''' </summary>
     Private Sub Form3_Setup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        TextBoxStartSql.Text = "Bitte zuerst SQL Mode starten!"
+        TextBoxStartSql.Text = Class1.t_StartSQLMode
 
 
-        GroupBox3.Text = "RS232 End Char (Serial Mode only!)"
-        GroupPanel4.Text = "Fix data after RX:"
-        GroupPanel6.Text = "SQL Dest. Table"
-        GroupPanel7.Text = "SQL Field Names"
-        TextBox1.Text = "After changing values please save and close setup and then start setup again!"
-        TextBox2.Text = "Leave empty if field not needed in SQL database!"
-        LB_NoCom.Text = "No Serial Ports Available!"
-        CheckBox_RemoveNullByte.Text = "Remove NULL Byte(s) in Data"
+        GroupBox3.Text = Class1.t_COMEndzeichen
+        GroupPanel4.Text = Class1.t_Nach_RX_Eingaben
+        GroupPanel6.Text = Class1.t_SQLZieltabelle
+        GroupPanel7.Text = Class1.t_SQLFeldnamen
+        TextBox1.Text = Class1.t_BitteSetupneustarten
+        TextBox2.Text = Class1.t_Leer_Wenn_Nicht_Benoetigt
+        LB_NoCom.Text = Class1.t_NoSerialPorts
+        CheckBox_RemoveNullByte.Text = Class1.t_NullBytesEntfernen
 
-        TabItem6.Text = "SQL Weight List"
+        TabItem6.Text = Class1.t_SQL_Wiegeliste
 
 
-        GroupPanel8.Text = "SQL Table"
+        GroupPanel8.Text = Class1.t_SQLTabelle
 
 
         ' Captions read "[column name]: header text", so the user sees both the internal column

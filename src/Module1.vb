@@ -92,7 +92,7 @@ Module Module1
 
 #End Region
 
-#Region "Save if Coluyhmn Exist"
+#Region "Save if Column Exist"
 
     Public Sub SaveValuesIfColExist(ByVal ColString As String, ByVal myAdv As System.Data.DataRowView, ByVal DestString As String, ByVal xValue As String)
         If Form1.DataGridViewX1.Columns(ColString).Visible Then
