@@ -111,7 +111,6 @@ Partial Public Class Form1
 
     Private Sub BT_SQLBarcode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_SQLBarcode.Click
         Dim ItemNo As String
-        Dim SQL_String As String
         Dim SQL_Selection As String
         Dim SQL_Filter As String
 
